@@ -1,5 +1,8 @@
 Module TUSBKDIO
 
+    Public Const TUSBKDIO_DEV_MAX As Short = 16
+    Public Const TUSBKDIO_NO_ERROR As Short = 0
+
     Declare Function TUSBK16DIO_Dir Lib "TUSBKDIO.DLL" (ByVal Id As Short, ByVal Port As Byte,
                                                ByVal Direction As Byte) As Short
     Declare Function TUSBK16DIO_PortWrite Lib "TUSBKDIO.DLL" (ByVal Id As Short, ByVal Port As Byte,
