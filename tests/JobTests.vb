@@ -22,13 +22,17 @@ Public Class JobTests
         Directory.Delete(UnitDir, True)
     End Sub
 
+    Private Function UnitFile(ByVal Id As Integer) As String
+        Return Path.Combine(UnitDir, Id.ToString())
+    End Function
+
     Private Sub WriteUnit(ByVal Id As Integer, ByVal Unit As String)
-        File.WriteAllText(Path.Combine(UnitDir, Id.ToString()), Unit)
+        File.WriteAllText(UnitFile(Id), Unit)
     End Sub
 
     ' Field Index of unit Id's file: 3 is port 2's direction, 5 its latch.
     Private Function UnitField(ByVal Id As Integer, ByVal Index As Integer) As Integer
-        Return Convert.ToInt32(File.ReadAllText(Path.Combine(UnitDir, Id.ToString())).Trim().Split(" "c)(Index), 16)
+        Return Convert.ToInt32(File.ReadAllText(UnitFile(Id)).Trim().Split(" "c)(Index), 16)
     End Function
 
     ' Pumps events until Done answers True, for at most three seconds.
@@ -103,7 +107,7 @@ Public Class JobTests
     <Test>
     Public Sub UnpluggedPanelHidesAndComesBackWithTheUnitsState()
         Dim P As KDIOForm = Start(0, "0 0 0 1 0 0x01")
-        File.Delete(Path.Combine(UnitDir, "0"))
+        File.Delete(UnitFile(0))
         Assert.That(WaitFor(Function() Not P.Visible))
         WriteUnit(0, "0 0 0 1 0 0x03")
         Assert.That(WaitFor(Function() P.Visible))
@@ -139,7 +143,7 @@ Public Class JobTests
     <Test>
     Public Sub DriverErrorsAreTold()
         Dim P As KDIOForm = Start(0, "0 0 0 1 0 0")
-        File.Delete(Path.Combine(UnitDir, "0"))
+        File.Delete(UnitFile(0))
         Assert.That(MessageOf(Sub() P.P2OUT0.Checked = True), [Is].EqualTo("デバイスが見つかりませんでした"))
         Assert.That(MessageOf(Sub() TUSBK02AD_ErrorDisp(1)), [Is].EqualTo("不明なエラーです"))
     End Sub
