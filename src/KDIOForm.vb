@@ -77,6 +77,8 @@ Public Class KDIOForm
     'フォームロード
     Private Sub KDIOForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' SetId and IoCheck index these arrays, so this must run before SetId is called.
+        ' Port 1 has no boxes on the form; these unshown ones hold SetId's copy of its latch bits.
+        P1OUT = New System.Windows.Forms.CheckBox() {New CheckBox, New CheckBox, New CheckBox, New CheckBox, New CheckBox, New CheckBox, New CheckBox, New CheckBox}
         P2OUT = New System.Windows.Forms.CheckBox() {P2OUT0, P2OUT1, P2OUT2, P2OUT3, P2OUT4, P2OUT5, P2OUT6, P2OUT7}
         P1ST = New System.Windows.Forms.Label() {P1ST0, P1ST1, P1ST2, P1ST3, P1ST4, P1ST5, P1ST6, P1ST7}
         P2ST = New System.Windows.Forms.Label() {P2ST0, P2ST1, P2ST2, P2ST3, P2ST4, P2ST5, P2ST6, P2ST7}

@@ -87,7 +87,7 @@ Public Class JobTests
 
     <Test>
     Public Sub PanelShowsDirectionLatchAndInputs()
-        Dim P As KDIOForm = Start(0, "0x0F 0 0 1 0 0x05")
+        Dim P As KDIOForm = Start(0, "0x0F 0 0 1 0x80 0x05")
         Assert.That(P.P2IOSEL2.Checked And Not P.P2IOSEL1.Checked)
         For I As Integer = 0 To 7
             Assert.That(DirectCast(P.Controls.Find("P2OUT" & I, True)(0), CheckBox).Checked, [Is].EqualTo(I = 0 Or I = 2), "P2OUT" & I)
