@@ -24,7 +24,7 @@ Public Class KDIOForm
         '入出力ポート設定値の取得
         Ret = TUSBK16DIO_DirRead(DevId, IOSEL1, IOSEL2)
         '戻り値が0以外であればエラーが発生している
-        If Ret <> 0 Then
+        If Ret <> TUSBKDIO_NO_ERROR Then
             'エラー表示
             TUSBK02AD_ErrorDisp(Ret)
             '処理が正常に行われないので終了する
@@ -44,7 +44,7 @@ Public Class KDIOForm
 
         '出力ポート値の取得
         Ret = TUSBK16DIO_OutputRead(DevId, DOUTStatus(0), DOUTStatus(1))
-        If Ret <> 0 Then
+        If Ret <> TUSBKDIO_NO_ERROR Then
             'エラー表示
             TUSBK02AD_ErrorDisp(Ret)
             '処理が正常に行われないので終了する
@@ -136,7 +136,7 @@ Public Class KDIOForm
 
         Ret = TUSBK16DIO_PortWrite(DevId, 0, DOUTStatus(0))
         '戻り値が0以外であればエラーが発生している
-        If Ret <> 0 Then
+        If Ret <> TUSBKDIO_NO_ERROR Then
             'エラー表示
             TUSBK02AD_ErrorDisp(Ret)
         End If
@@ -150,7 +150,7 @@ Public Class KDIOForm
         If (sender.Checked) Then
             ' Port number 1 is the second port, the same numbering PortWrite uses.
             Ret = TUSBK16DIO_Dir(DevId, 1, 0)
-            If Ret <> 0 Then
+            If Ret <> TUSBKDIO_NO_ERROR Then
                 TUSBK02AD_ErrorDisp(Ret)
             End If
         End If
@@ -160,7 +160,7 @@ Public Class KDIOForm
         Dim Ret As Short
         If (sender.Checked) Then
             Ret = TUSBK16DIO_Dir(DevId, 1, 1)
-            If Ret <> 0 Then
+            If Ret <> TUSBKDIO_NO_ERROR Then
                 TUSBK02AD_ErrorDisp(Ret)
             End If
         End If
@@ -183,7 +183,7 @@ Public Class KDIOForm
         ' seeds it from TUSBK16DIO_OutputRead.
         Ret = TUSBK16DIO_PortWrite(DevId, 1, DOUTStatus(1))
         '戻り値が0以外であればエラーが発生している
-        If Ret <> 0 Then
+        If Ret <> TUSBKDIO_NO_ERROR Then
             'エラー表示
             TUSBK02AD_ErrorDisp(Ret)
         End If
